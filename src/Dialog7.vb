@@ -24,11 +24,13 @@ Public Class Dialog7
     End Sub
 
     ''' <summary>
-    ''' Validate commits the cell being edited and EndEdit commits the current row; skip either and
-    ''' the last change stays out of the data set, so UpdateAll never writes it.
+    ''' Validate and the grid's EndEdit commit the cell being edited (under Mono only the grid's
+    ''' EndEdit does) and the binding source's EndEdit commits the current row; skip them and the
+    ''' last change stays out of the data set, so UpdateAll never writes it.
     ''' </summary>
     Private Sub GelogiesystemBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GelogiesystemBindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.GelogiesystemDataGridView.EndEdit()
         Me.GelogiesystemBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.MilchstrasseDBDataSet)
 
@@ -36,8 +38,11 @@ Public Class Dialog7
 
     Private Sub Dialog7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so each load replaces the table's rows instead of appending
-        ' duplicates.
+        ' duplicates. The grid is bound after the rows are in: under Mono a grid bound to the
+        ' empty table moves to its new row as the rows arrive, adds a blank row and shows none.
+        Me.GelogiesystemDataGridView.DataSource = Nothing
         Me.GelogiesystemTableAdapter.Fill(Me.MilchstrasseDBDataSet.Gelogiesystem)
+        Me.GelogiesystemDataGridView.DataSource = Me.GelogiesystemBindingSource
 
     End Sub
 

@@ -315,8 +315,11 @@ Public Class Textkorr
     'Drucken mit RichBox_Text
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim einstellung As New StringFormat
-        Dim Druckflaeche As New RectangleF(e.MarginBounds.Left, e.MarginBounds.Top, e.MarginBounds.Width, e.MarginBounds.Height)
-        Dim AusschnittDruckFlaeche As New SizeF(e.MarginBounds.Width, e.MarginBounds.Height - DruckFont.GetHeight(e.Graphics))
+        ' Drawn in points (MarginBounds is in hundredths of an inch): Mono measures text in the
+        ' printer's points whatever the page unit, so in any other unit text was lost between pages.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim Druckflaeche As New RectangleF(e.MarginBounds.Left * 0.72F, e.MarginBounds.Top * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
+        Dim AusschnittDruckFlaeche As New SizeF(Druckflaeche.Width, Druckflaeche.Height - DruckFont.GetHeight(e.Graphics))
         Dim eingepasst, Zeilen As Integer
 
         einstellung.Trimming = StringTrimming.Word        ' Smartdruck
@@ -389,7 +392,7 @@ Public Class Textkorr
         Me.Close()
 
         ' Me.Close() does not leave this method, so the new form is still created and shown.
-        Dim frm As New Textanzeige
+        Dim frm As New Textkorr
         frm.Show()
 
     End Sub

@@ -238,13 +238,16 @@ Public Class Drucken
         ' Format verwenden, um den abzudruckenden Text anzupassen
         Dim imText As New StringFormat()
 
-        ' Druckfläche innerhalb der Seitenränder festlegen
-        Dim Druckfläche As RectangleF = New RectangleF(e.MarginBounds.Left, _
-        e.MarginBounds.Top, e.MarginBounds.Width, e.MarginBounds.Height)
+        ' Druckfläche innerhalb der Seitenränder festlegen, in Punkten (MarginBounds is in
+        ' hundredths of an inch): Mono measures text in the printer's points whatever the page
+        ' unit, so in any other unit text was lost between pages.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim Druckfläche As RectangleF = New RectangleF(e.MarginBounds.Left * 0.72F, _
+        e.MarginBounds.Top * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
 
         ' Verfügbare Fläche abzüglich einer Zeilenhöhe der Schrift berechnen
         Dim GeschätzteAbmessungen As SizeF = New SizeF( _
-        e.MarginBounds.Width, e.MarginBounds.Height - DruckFont.GetHeight(e.Graphics))
+        Druckfläche.Width, Druckfläche.Height - DruckFont.GetHeight(e.Graphics))
 
         ' Wort um Wort umbrechen
         imText.Trimming = StringTrimming.Word
@@ -325,7 +328,7 @@ Public Class Drucken
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Me.Close()
-        Dim form4 As New Textanzeige
+        Dim form4 As New Textkorr
         form4.Show()
     End Sub
 End Class

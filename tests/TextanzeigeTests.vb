@@ -1,0 +1,86 @@
+Public Class TextanzeigeTests
+
+    Private Shared Function Zeilen(ByVal liste As ListView) As List(Of String)
+        Return liste.Items.Cast(Of ListViewItem)().Select(Function(z) String.Join("|", z.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
+    End Function
+
+    Private Shared Sub Eingeben(ByVal f As Textkorr, ByVal ParamArray felder() As String)
+        f.TextBox1.Text = felder(0)
+        f.TextBox29.Text = felder(1)
+        f.TextBox30.Text = felder(2)
+        f.TextBox31.Text = felder(3)
+        f.TextBox32.Text = felder(4)
+        f.TextBox33.Text = felder(5)
+        f.TextBox34.Text = felder(6)
+        f.Button6.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Hinzufuegen_und_Entf_loeschen_Zeilen()
+        Dim f As New Textkorr
+        f.Show()
+        Eingeben(f, "Datei", "a", "b", "c", "d", "e", "f")
+        Eingeben(f, "Datei", "g", "h", "i", "j", "k", "l")
+        Eingeben(f, "Datei", "m", "n", "o", "p", "q", "r")
+        Assert.Equal({"Datei|a|b|c|d|e|f", "Datei|g|h|i|j|k|l", "Datei|m|n|o|p|q|r"}, Zeilen(f.ListView1))
+
+        f.ListView1.Items(0).Selected = True
+        f.ListView1.Items(2).Selected = True
+        Taste(f, Keys.Delete)
+        Assert.Equal({"Datei|g|h|i|j|k|l"}, Zeilen(f.ListView1))
+
+        Dim label3 = f.Controls.Find("Label3", True).Single()
+        Dim meldungen = Bedienen(Sub() Klicken(label3), Ok())
+        Assert.Equal({"Textzeile mit Maus auswählen: farblich hervorgehoben; dann Taste: Entf"}, meldungen)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Speichern_und_Laden_geben_die_Zeilen_zurueck()
+        Dim pfad = IO.Path.Combine(NeuerOrdner(), "Readme.txt")
+        Dim f As New Textkorr
+        f.Show()
+        Eingeben(f, "Liesmich", "a", "b", "c", "d", "e", "Rest \ mit \ Strichen")
+        Eingeben(f, "Liesmich", "g", "h", "i", "j", "k", "l")
+        Bedienen(Sub() f.Button4.PerformClick(), Datei(pfad))
+        Assert.Equal({"Liesmich\a\b\c\d\e\Rest \ mit \ Strichen", "Liesmich\g\h\i\j\k\l"}, IO.File.ReadAllLines(pfad))
+
+        Dim neu As New Textkorr
+        neu.Show()
+        Dim laden = neu.Controls.Find("Button5", True).Single()
+        Assert.False(laden.Enabled)
+        neu.Button3.PerformClick()
+        Assert.True(laden.Enabled)
+        Bedienen(Sub() CType(laden, Button).PerformClick(), Datei(pfad))
+        Assert.Equal(Zeilen(f.ListView1), Zeilen(neu.ListView1))
+        f.Close()
+        neu.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Zeile_mit_zu_wenig_Strichen_meldet_den_Fehler_und_behaelt_die_Zeilen_davor()
+        Dim pfad = IO.Path.Combine(NeuerOrdner(), "Readme.txt")
+        IO.File.WriteAllLines(pfad, {"x\1\2\3\4\5\6", "y\1\2", "z\1\2\3\4\5\6"})
+        Dim f As New Textkorr
+        f.Show()
+        f.Button3.PerformClick()
+        Dim meldungen = Bedienen(Sub() CType(f.Controls.Find("Button5", True).Single(), Button).PerformClick(), Datei(pfad), Ok())
+        Assert.NotEmpty(meldungen.Single())
+        Assert.Equal({"x|1|2|3|4|5|6"}, Zeilen(f.ListView1))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Laden_endet_an_einer_leeren_Zeile()
+        Dim pfad = IO.Path.Combine(NeuerOrdner(), "Readme.txt")
+        IO.File.WriteAllLines(pfad, {"x\1\2\3\4\5\6", "", "z\1\2\3\4\5\6"})
+        Dim f As New Textkorr
+        f.Show()
+        f.Button3.PerformClick()
+        Dim meldungen = Bedienen(Sub() CType(f.Controls.Find("Button5", True).Single(), Button).PerformClick(), Datei(pfad))
+        Assert.Empty(meldungen)
+        Assert.Equal({"x|1|2|3|4|5|6"}, Zeilen(f.ListView1))
+        f.Close()
+    End Sub
+
+End Class
