@@ -1,7 +1,8 @@
 Public Class StartTests
 
+    ''' <summary>The program's open forms; Mono's printing status dialogs are left out.</summary>
     Private Shared Function Offen() As List(Of Form)
-        Return Application.OpenForms.Cast(Of Form)().ToList()
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Assembly Is GetType(Form1).Assembly).ToList()
     End Function
 
     Private Shared Sub AlleSchliessen()
