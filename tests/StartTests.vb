@@ -11,6 +11,11 @@ Public Class StartTests
         Next
     End Sub
 
+    ''' <summary>Each test starts with none of the program's forms open.</summary>
+    Public Sub New()
+        AlleSchliessen()
+    End Sub
+
     <Fact>
     Public Sub Programm_startet_mit_der_Startseite_und_ihre_Knoepfe_oeffnen_die_Formulare()
         Dim titel As New List(Of String)
