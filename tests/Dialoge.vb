@@ -59,6 +59,25 @@ Friend Module Dialoge
                End Sub
     End Function
 
+    ''' <summary>The control of form f with that name, private ones too.</summary>
+    Function Element(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True).Single(), T)
+    End Function
+
+    ''' <summary>Fills the seven fields of Textanzeige or Drucken and adds them as a row.</summary>
+    Sub Eingeben(ByVal f As Form, ByVal ParamArray felder() As String)
+        Dim namen = {"TextBox1", "TextBox29", "TextBox30", "TextBox31", "TextBox32", "TextBox33", "TextBox34"}
+        For i = 0 To 6
+            Element(Of TextBox)(f, namen(i)).Text = felder(i)
+        Next
+        Element(Of Button)(f, "Button6").PerformClick()
+    End Sub
+
+    ''' <summary>The rows of a list, fields joined by "|".</summary>
+    Function Zeilen(ByVal liste As ListView) As List(Of String)
+        Return liste.Items.Cast(Of ListViewItem)().Select(Function(z) String.Join("|", z.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
+    End Function
+
     ''' <summary>The control and all controls inside it.</summary>
     Function Alles(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(k) Alles(k)).Prepend(c)

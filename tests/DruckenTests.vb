@@ -1,20 +1,5 @@
 Public Class DruckenTests
 
-    Private Shared Function Zeilen(ByVal liste As ListView) As List(Of String)
-        Return liste.Items.Cast(Of ListViewItem)().Select(Function(z) String.Join("|", z.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
-    End Function
-
-    Private Shared Sub Eingeben(ByVal f As Drucken, ByVal ParamArray felder() As String)
-        f.TextBox1.Text = felder(0)
-        f.TextBox29.Text = felder(1)
-        f.TextBox30.Text = felder(2)
-        f.TextBox31.Text = felder(3)
-        f.TextBox32.Text = felder(4)
-        f.TextBox33.Text = felder(5)
-        f.TextBox34.Text = felder(6)
-        f.Button6.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub Daten_hinzufuegen_leert_die_Felder_und_Entf_loescht_Zeilen()
         Dim f As New Drucken
@@ -43,7 +28,7 @@ Public Class DruckenTests
 
         Dim neu As New Drucken
         neu.Show()
-        Dim laden = CType(neu.Controls.Find("Button5", True).Single(), Button)
+        Dim laden = Element(Of Button)(neu, "Button5")
         Assert.False(laden.Enabled)
         neu.Button7.PerformClick()
         Bedienen(Sub() laden.PerformClick(), Datei(pfad))
@@ -72,7 +57,7 @@ Public Class DruckenTests
         Dim f As New Drucken
         f.Show()
         f.Button7.PerformClick()
-        Dim meldungen = Bedienen(Sub() CType(f.Controls.Find("Button5", True).Single(), Button).PerformClick(), Datei(pfad), Ok())
+        Dim meldungen = Bedienen(Sub() Element(Of Button)(f, "Button5").PerformClick(), Datei(pfad), Ok())
         Assert.NotEmpty(meldungen.Single())
         Assert.Equal({"Erde.dat|1|2|3|4|5|6"}, Zeilen(f.ListView1))
         Assert.Equal("Erde.dat - 1 - 2 - 3 - 4 - 5 _ 6", f.Label24.Text)

@@ -41,7 +41,7 @@ Public Class StartTests
         For Each knopf In {"Button1=Form1:Startseite", "Button2=Form11:Zeitachse", "Button4=Form16:genaue Darstellung", "Button3=", "OK_Button=", "Cancel_Button="}
             Dim f As New Dialog7
             f.Show()
-            CType(f.Controls.Find(knopf.Split("="c)(0), True).Single(), Button).PerformClick()
+            Element(Of Button)(f, knopf.Split("="c)(0)).PerformClick()
             Assert.True(f.IsDisposed)
             Assert.Equal(knopf.Split("="c)(1), String.Join(",", Offen().Select(Function(o) o.GetType().Name & ":" & o.Text)))
             AlleSchliessen()
@@ -69,7 +69,7 @@ Public Class StartTests
 
         For Each f As Form In {New Textkorr(), New Drucken()}
             f.Show()
-            CType(f.Controls.Find("Button2", True).Single(), Button).PerformClick()
+            Element(Of Button)(f, "Button2").PerformClick()
             Assert.Empty(Offen())
         Next
 

@@ -1,20 +1,5 @@
 Public Class TextanzeigeTests
 
-    Private Shared Function Zeilen(ByVal liste As ListView) As List(Of String)
-        Return liste.Items.Cast(Of ListViewItem)().Select(Function(z) String.Join("|", z.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
-    End Function
-
-    Private Shared Sub Eingeben(ByVal f As Textkorr, ByVal ParamArray felder() As String)
-        f.TextBox1.Text = felder(0)
-        f.TextBox29.Text = felder(1)
-        f.TextBox30.Text = felder(2)
-        f.TextBox31.Text = felder(3)
-        f.TextBox32.Text = felder(4)
-        f.TextBox33.Text = felder(5)
-        f.TextBox34.Text = felder(6)
-        f.Button6.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub Hinzufuegen_und_Entf_loeschen_Zeilen()
         Dim f As New Textkorr
@@ -29,7 +14,7 @@ Public Class TextanzeigeTests
         Taste(f, Keys.Delete)
         Assert.Equal({"Datei|g|h|i|j|k|l"}, Zeilen(f.ListView1))
 
-        Dim label3 = f.Controls.Find("Label3", True).Single()
+        Dim label3 = Element(Of Control)(f, "Label3")
         Dim meldungen = Bedienen(Sub() Klicken(label3), Ok())
         Assert.Equal({"Textzeile mit Maus auswählen: farblich hervorgehoben; dann Taste: Entf"}, meldungen)
         f.Close()
@@ -47,11 +32,11 @@ Public Class TextanzeigeTests
 
         Dim neu As New Textkorr
         neu.Show()
-        Dim laden = neu.Controls.Find("Button5", True).Single()
+        Dim laden = Element(Of Button)(neu, "Button5")
         Assert.False(laden.Enabled)
         neu.Button3.PerformClick()
         Assert.True(laden.Enabled)
-        Bedienen(Sub() CType(laden, Button).PerformClick(), Datei(pfad))
+        Bedienen(Sub() laden.PerformClick(), Datei(pfad))
         Assert.Equal(Zeilen(f.ListView1), Zeilen(neu.ListView1))
         f.Close()
         neu.Close()
@@ -64,7 +49,7 @@ Public Class TextanzeigeTests
         Dim f As New Textkorr
         f.Show()
         f.Button3.PerformClick()
-        Dim meldungen = Bedienen(Sub() CType(f.Controls.Find("Button5", True).Single(), Button).PerformClick(), Datei(pfad), Ok())
+        Dim meldungen = Bedienen(Sub() Element(Of Button)(f, "Button5").PerformClick(), Datei(pfad), Ok())
         Assert.NotEmpty(meldungen.Single())
         Assert.Equal({"x|1|2|3|4|5|6"}, Zeilen(f.ListView1))
         f.Close()
@@ -77,7 +62,7 @@ Public Class TextanzeigeTests
         Dim f As New Textkorr
         f.Show()
         f.Button3.PerformClick()
-        Dim meldungen = Bedienen(Sub() CType(f.Controls.Find("Button5", True).Single(), Button).PerformClick(), Datei(pfad))
+        Dim meldungen = Bedienen(Sub() Element(Of Button)(f, "Button5").PerformClick(), Datei(pfad))
         Assert.Empty(meldungen)
         Assert.Equal({"x|1|2|3|4|5|6"}, Zeilen(f.ListView1))
         f.Close()
