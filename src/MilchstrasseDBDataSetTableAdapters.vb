@@ -33,10 +33,6 @@ Namespace MilchstrasseDBDataSetTableAdapters
             Return Me.Adapter.Fill(dataTable)
         End Function
 
-        Public Overridable Overloads Function Update(ByVal dataTable As MilchstrasseDBDataSet.GelogiesystemDataTable) As Integer
-            Return Me.Adapter.Update(dataTable)
-        End Function
-
         Public Overridable Overloads Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
             Return Me.Adapter.Update(dataRows)
         End Function
