@@ -73,6 +73,19 @@ Friend Module Dialoge
         Element(Of Button)(f, "Button6").PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Writes zeilen to a file, shows f, clicks its warning button warnknopf and loads the file
+    ''' with "Von Datei laden" (Button5), answering the further dialogs with weitere. Returns the
+    ''' texts of the message boxes answered.
+    ''' </summary>
+    Function DateiLaden(ByVal f As Form, ByVal warnknopf As String, ByVal zeilen() As String, ByVal ParamArray weitere() As Action(Of Form)) As List(Of String)
+        Dim pfad = IO.Path.Combine(NeuerOrdner(), "Daten.txt")
+        IO.File.WriteAllLines(pfad, zeilen)
+        f.Show()
+        Element(Of Button)(f, warnknopf).PerformClick()
+        Return Bedienen(Sub() Element(Of Button)(f, "Button5").PerformClick(), weitere.Prepend(Datei(pfad)).ToArray())
+    End Function
+
     ''' <summary>The rows of a list, fields joined by "|".</summary>
     Function Zeilen(ByVal liste As ListView) As List(Of String)
         Return liste.Items.Cast(Of ListViewItem)().Select(Function(z) String.Join("|", z.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()

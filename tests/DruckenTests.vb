@@ -52,12 +52,8 @@ Public Class DruckenTests
 
     <Fact>
     Public Sub Zeile_mit_zu_wenig_Strichen_meldet_den_Fehler_und_behaelt_die_Zeilen_davor()
-        Dim pfad = IO.Path.Combine(NeuerOrdner(), "Milchstrasse.dat")
-        IO.File.WriteAllLines(pfad, {"Erde.dat\1\2\3\4\5\6", "Mond.dat\1\2\3\4"})
         Dim f As New Drucken
-        f.Show()
-        f.Button7.PerformClick()
-        Dim meldungen = Bedienen(Sub() Element(Of Button)(f, "Button5").PerformClick(), Datei(pfad), Ok())
+        Dim meldungen = DateiLaden(f, "Button7", {"Erde.dat\1\2\3\4\5\6", "Mond.dat\1\2\3\4"}, Ok())
         Assert.NotEmpty(meldungen.Single())
         Assert.Equal({"Erde.dat|1|2|3|4|5|6"}, Zeilen(f.ListView1))
         Assert.Equal("Erde.dat - 1 - 2 - 3 - 4 - 5 _ 6", f.Label24.Text)

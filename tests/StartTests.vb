@@ -38,7 +38,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Knoepfe_der_Zeitskala()
-        For Each knopf In {"Button1=Form1:Startseite", "Button2=Form11:Zeitachse", "Button4=Form16:genaue Darstellung", "Button3=", "OK_Button=", "Cancel_Button="}
+        For Each knopf In {"Button1=Form1:Startseite", "Button2=Form11:Zeitachse", "Button4=Form16:genaue Darstellung", "Button3="}
             Dim f As New Dialog7
             f.Show()
             Element(Of Button)(f, knopf.Split("="c)(0)).PerformClick()

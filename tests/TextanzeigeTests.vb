@@ -44,12 +44,8 @@ Public Class TextanzeigeTests
 
     <Fact>
     Public Sub Zeile_mit_zu_wenig_Strichen_meldet_den_Fehler_und_behaelt_die_Zeilen_davor()
-        Dim pfad = IO.Path.Combine(NeuerOrdner(), "Readme.txt")
-        IO.File.WriteAllLines(pfad, {"x\1\2\3\4\5\6", "y\1\2", "z\1\2\3\4\5\6"})
         Dim f As New Textkorr
-        f.Show()
-        f.Button3.PerformClick()
-        Dim meldungen = Bedienen(Sub() Element(Of Button)(f, "Button5").PerformClick(), Datei(pfad), Ok())
+        Dim meldungen = DateiLaden(f, "Button3", {"x\1\2\3\4\5\6", "y\1\2", "z\1\2\3\4\5\6"}, Ok())
         Assert.NotEmpty(meldungen.Single())
         Assert.Equal({"x|1|2|3|4|5|6"}, Zeilen(f.ListView1))
         f.Close()
@@ -57,13 +53,8 @@ Public Class TextanzeigeTests
 
     <Fact>
     Public Sub Laden_endet_an_einer_leeren_Zeile()
-        Dim pfad = IO.Path.Combine(NeuerOrdner(), "Readme.txt")
-        IO.File.WriteAllLines(pfad, {"x\1\2\3\4\5\6", "", "z\1\2\3\4\5\6"})
         Dim f As New Textkorr
-        f.Show()
-        f.Button3.PerformClick()
-        Dim meldungen = Bedienen(Sub() Element(Of Button)(f, "Button5").PerformClick(), Datei(pfad))
-        Assert.Empty(meldungen)
+        Assert.Empty(DateiLaden(f, "Button3", {"x\1\2\3\4\5\6", "", "z\1\2\3\4\5\6"}))
         Assert.Equal({"x|1|2|3|4|5|6"}, Zeilen(f.ListView1))
         f.Close()
     End Sub
