@@ -21,10 +21,20 @@ Namespace MilchstrasseDBDataSetTableAdapters
                 If (Me._adapter Is Nothing) Then
                     Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT * FROM Gelogiesystem", ConnectionString)
                     Dim builder As New Global.Mono.Data.Sqlite.SqliteCommandBuilder(Me._adapter)
+                    AddHandler Me._adapter.RowUpdated, AddressOf Me.Adapter_RowUpdated
                 End If
                 Return Me._adapter
             End Get
         End Property
+
+        'After each INSERT the row takes the ID that SQLite gave it in place of its temporary negative one.
+        Private Sub Adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.System.Data.Common.RowUpdatedEventArgs)
+            If (e.StatementType = Global.System.Data.StatementType.Insert AndAlso e.Errors Is Nothing) Then
+                Using command As New Global.Mono.Data.Sqlite.SqliteCommand("SELECT last_insert_rowid()", e.Command.Connection)
+                    e.Row("ID") = command.ExecuteScalar()
+                End Using
+            End If
+        End Sub
 
         Public Overridable Function Fill(ByVal dataTable As MilchstrasseDBDataSet.GelogiesystemDataTable) As Integer
             If (Me.ClearBeforeFill = True) Then

@@ -61,14 +61,19 @@ Public Class ZeitskalaTests
         f.GelogiesystemBindingNavigatorSaveItem.PerformClick()
         Assert.Equal({"Perm", "Trias", "Jura"}, Abfrage("SELECT Erdalter FROM Gelogiesystem ORDER BY ID"))
 
+        Tippen(f, 2, "Kreide")
+        f.GelogiesystemBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"Perm", "Trias", "Kreide"}, Abfrage("SELECT Erdalter FROM Gelogiesystem ORDER BY ID"))
+        Assert.Equal(Abfrage("SELECT ID FROM Gelogiesystem WHERE Erdalter = @p0", "Kreide")(0), Spalte(f, "DataGridViewTextBoxColumn1")(2))
+
         Tippen(f, 0, "Karbon")
         f.GelogiesystemBindingSource.Position = 1
         f.BindingNavigatorDeleteItem.PerformClick()
         f.GelogiesystemBindingNavigatorSaveItem.PerformClick()
         f.Close()
-        Assert.Equal({"Karbon", "Jura"}, Abfrage("SELECT Erdalter FROM Gelogiesystem ORDER BY ID"))
+        Assert.Equal({"Karbon", "Kreide"}, Abfrage("SELECT Erdalter FROM Gelogiesystem ORDER BY ID"))
         Dim neu = Geoeffnet()
-        Assert.Equal({"Karbon", "Jura"}, Spalte(neu, "DataGridViewTextBoxColumn2"))
+        Assert.Equal({"Karbon", "Kreide"}, Spalte(neu, "DataGridViewTextBoxColumn2"))
         neu.Close()
     End Sub
 
