@@ -120,10 +120,10 @@ Public Class Textkorr
                                 sText = "\"
 
                             End If
-                            sw.Write(sText & ListView1.Items(Cnt_Row).SubItems(Cnt_Col).Text)
+                            sw.Write(sText & Maskieren(ListView1.Items(Cnt_Row).SubItems(Cnt_Col).Text))
                         Next Cnt_Col
-                        ' One row per line; line breaks inside the multiline fields would split a
-                        ' row when read back line by line.
+                        ' One row per line; Maskieren writes line breaks inside the multiline
+                        ' fields as %0D%0A, so they don't split the row.
                         sw.WriteLine()
 
                     Next Cnt_Row
@@ -156,89 +156,88 @@ Public Class Textkorr
                 If .ShowDialog() = DialogResult.OK Then
 
                     Dim fs As New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read)
-                    Dim sr As New StreamReader(fs)
-                    Dim sText As String ' Textzeile aus Datei	
+                    Using sr As New StreamReader(fs)
+                        Dim sText As String ' Textzeile aus Datei	
 
-                    Dim Startzeiger As Integer      ' Sprungmarke 1. Zeichen von rechts nach links
-                    Dim Pruefadresse As Integer     ' merken der 1.Adresse
-                    Dim ende As Integer             ' .IndexOf (Zeichenkette, [Startzeiger])
+                        Dim Startzeiger As Integer      ' Sprungmarke 1. Zeichen von rechts nach links
+                        Dim Pruefadresse As Integer     ' merken der 1.Adresse
+                        Dim ende As Integer             ' .IndexOf (Zeichenkette, [Startzeiger])
 
-                    Dim Text_Spalte1 As String      ' Text1 Datensatz„Item“	  
-                    Dim Text_Spalte2 As String      ' Text2 Datensatz„Item“	  
-                    Dim Text_Spalte3 As String      ' Text3 Datensatz„Item“	  
-                    Dim Text_Spalte4 As String      ' Text4 Datensatz„Item“	  
-                    Dim Text_Spalte5 As String      ' Text5 Datensatz„Item“	  
-                    Dim Text_Spalte6 As String      ' Text6 Datensatz„Item“	  
-                    Dim Text_Spalte7 As String      ' Text7 Datensatz„Item“	  
+                        Dim Text_Spalte1 As String      ' Text1 Datensatz„Item“	  
+                        Dim Text_Spalte2 As String      ' Text2 Datensatz„Item“	  
+                        Dim Text_Spalte3 As String      ' Text3 Datensatz„Item“	  
+                        Dim Text_Spalte4 As String      ' Text4 Datensatz„Item“	  
+                        Dim Text_Spalte5 As String      ' Text5 Datensatz„Item“	  
+                        Dim Text_Spalte6 As String      ' Text6 Datensatz„Item“	  
+                        Dim Text_Spalte7 As String      ' Text7 Datensatz„Item“	  
 
-                    sText = sr.ReadLine()   ' erste Textzeile lesen
-                    Startzeiger = 0         ' Sprungmarke Anfangssetzen
-                    Pruefadresse = 0
-                    ende = 0                'Sprungmarke Anfang setzen
+                        sText = sr.ReadLine()   ' erste Textzeile lesen
+                        Startzeiger = 0         ' Sprungmarke Anfangssetzen
+                        Pruefadresse = 0
+                        ende = 0                'Sprungmarke Anfang setzen
 
 
-                    ' VB compares Nothing like an empty string, so an empty line also ends the
-                    ' load, not only the end of the file.
-                    While sText <> Nothing  ' Ablauf wird fortgesetzt solange Zeilen in der Datei vorhanden sind
-                        Startzeiger = 0         ' Sprungmarke: Anfangssetzung des 1 Zeichens
+                        ' VB compares Nothing like an empty string, so an empty line also ends the
+                        ' load, not only the end of the file.
+                        While sText <> Nothing  ' Ablauf wird fortgesetzt solange Zeilen in der Datei vorhanden sind
+                            Startzeiger = 0         ' Sprungmarke: Anfangssetzung des 1 Zeichens
 
-                        ' Each line must hold at least six backslashes; with fewer, IndexOf
-                        ' returns -1, Substring throws, and the Catch shows the message while rows
-                        ' added before stay in the list.
-                        ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das erste "\"
-                        ' Passing ende as the length only works because Startzeiger is 0 here,
-                        ' e.g. "Liesmich\..." gives ende 8 and the field "Liesmich".
-                        Text_Spalte1 = sText.Substring(Startzeiger, ende)    ' 1 Spaltenfeld z.B. von 0 bis 5
-                        Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das erste "\" überspringen; es steht links .
+                            ' Each line must hold at least six backslashes; with fewer, IndexOf
+                            ' returns -1, Substring throws, and the Catch shows the message while rows
+                            ' added before stay in the list.
+                            ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das erste "\"
+                            ' Passing ende as the length only works because Startzeiger is 0 here,
+                            ' e.g. "Liesmich\..." gives ende 8 and the field "Liesmich".
+                            Text_Spalte1 = Entmaskieren(sText.Substring(Startzeiger, ende))    ' 1 Spaltenfeld z.B. von 0 bis 5
+                            Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das erste "\" überspringen; es steht links .
 
-                        ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das nächste "\"
-                        Text_Spalte2 = sText.Substring(Startzeiger, ende - Startzeiger)    ' 2. Spaltenfeld
-                        Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das "\" überspringen; es steht links .
+                            ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das nächste "\"
+                            Text_Spalte2 = Entmaskieren(sText.Substring(Startzeiger, ende - Startzeiger))    ' 2. Spaltenfeld
+                            Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das "\" überspringen; es steht links .
 
-                        ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das nächste "\"
-                        Text_Spalte3 = sText.Substring(Startzeiger, ende - Startzeiger)    ' 3. Spaltenfeld
-                        Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das "\" überspringen; es steht links .
+                            ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das nächste "\"
+                            Text_Spalte3 = Entmaskieren(sText.Substring(Startzeiger, ende - Startzeiger))    ' 3. Spaltenfeld
+                            Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das "\" überspringen; es steht links .
 
-                        ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das nächste "\"
-                        Text_Spalte4 = sText.Substring(Startzeiger, ende - Startzeiger)    ' 4. Spaltenfeld
-                        Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das "\" überspringen; es steht links .
+                            ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das nächste "\"
+                            Text_Spalte4 = Entmaskieren(sText.Substring(Startzeiger, ende - Startzeiger))    ' 4. Spaltenfeld
+                            Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das "\" überspringen; es steht links .
 
-                        ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das nächste "\"
-                        Text_Spalte5 = sText.Substring(Startzeiger, ende - Startzeiger)    ' 5. Spaltenfeld
-                        Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das "\" überspringen; es steht links .
+                            ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das nächste "\"
+                            Text_Spalte5 = Entmaskieren(sText.Substring(Startzeiger, ende - Startzeiger))    ' 5. Spaltenfeld
+                            Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das "\" überspringen; es steht links .
 
-                        ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das nächste "\"
-                        Text_Spalte6 = sText.Substring(Startzeiger, ende - Startzeiger)    ' 6. Spaltenfeld
-                        Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das "\" überspringen; es steht links .
+                            ende = sText.IndexOf("\", Startzeiger)        'sucht in der Zeile das nächste "\"
+                            Text_Spalte6 = Entmaskieren(sText.Substring(Startzeiger, ende - Startzeiger))    ' 6. Spaltenfeld
+                            Startzeiger = ende + 1          'auf das nächste Zeichen schieben ,also das "\" überspringen; es steht links .
 
-                        ' The seventh field takes the rest of the line, so backslashes inside it
-                        ' survive; a backslash in any earlier field shifts all following fields.
-                        Text_Spalte7 = sText.Substring(Startzeiger)    'Rest von der bisherigen Sprungadresse
+                            ' The seventh field takes the rest of the line.
+                            Text_Spalte7 = Entmaskieren(sText.Substring(Startzeiger))    'Rest von der bisherigen Sprungadresse
 
-                        Dim was(6) As String    'Maximal soviel Spaltenelemente ( Textzeilen_Felder) sind möglich
+                            Dim was(6) As String    'Maximal soviel Spaltenelemente ( Textzeilen_Felder) sind möglich
 
-                        ' Datei "Readme.txt" mit Spaltenelementen zurückladen
+                            ' Datei "Readme.txt" mit Spaltenelementen zurückladen
 
-                        was(0) = Text_Spalte1
-                        was(1) = Text_Spalte2
-                        was(2) = Text_Spalte3
-                        was(3) = Text_Spalte4
-                        was(4) = Text_Spalte5
-                        was(5) = Text_Spalte6
-                        was(6) = Text_Spalte7
+                            was(0) = Text_Spalte1
+                            was(1) = Text_Spalte2
+                            was(2) = Text_Spalte3
+                            was(3) = Text_Spalte4
+                            was(4) = Text_Spalte5
+                            was(5) = Text_Spalte6
+                            was(6) = Text_Spalte7
 
-                        Dim lvwSummary As New ListViewItem(was)   ' ListViewzeile bilden aus einem temporären Array
+                            Dim lvwSummary As New ListViewItem(was)   ' ListViewzeile bilden aus einem temporären Array
 
-                        ' After loading, TextBox1 holds column 1 of the last row; through the
-                        ' TextChanged handlers this also becomes the column 1 value for rows added
-                        ' with Button6.
-                        TextBox1.Text = Text_Spalte1    'Anzeige des Textdateiname
+                            ' After loading, TextBox1 holds column 1 of the last row; through the
+                            ' TextChanged handlers this also becomes the column 1 value for rows added
+                            ' with Button6.
+                            TextBox1.Text = Text_Spalte1    'Anzeige des Textdateiname
 
-                        ListView1.Items.Add(lvwSummary) 'Eintragung in die Zeile, die aus Datei geladen wurde
-                        Startzeiger = 0
-                        sText = sr.ReadLine()   'zeilenweise aus Datei lesen
-                    End While
-                    sr.Close()
+                            ListView1.Items.Add(lvwSummary) 'Eintragung in die Zeile, die aus Datei geladen wurde
+                            Startzeiger = 0
+                            sText = sr.ReadLine()   'zeilenweise aus Datei lesen
+                        End While
+                    End Using
 
                 End If
             End With
@@ -272,12 +271,11 @@ Public Class Textkorr
     Private Sub btnÖffnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnÖffnen.Click
 
         OpenFileDialog1.Filter = "Textdateien (*.txt)|*.txt|Alle Dateien (*.*)|*.*"
-        OpenFileDialog1.ShowDialog()
 
-        If OpenFileDialog1.FileName <> "" Then
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
             Dim jspCurrentFile As String = OpenFileDialog1.FileName
             Try
-                Dim aktuelleDatei As New System.IO.FileStream(jspCurrentFile, IO.FileMode.Open)
+                Dim aktuelleDatei As New System.IO.FileStream(jspCurrentFile, IO.FileMode.Open, IO.FileAccess.Read)
                 RichTextBox1.LoadFile(aktuelleDatei, RichTextBoxStreamType.PlainText)
                 aktuelleDatei.Close()
                 ' Print text and the print and page setup buttons are only set once a file has

@@ -83,10 +83,9 @@ Public Class Drucken
                             If (sub_ind > 0) Then
                                 trenner = "\"
                             End If
-                            ' Fields are joined with "\" and nothing comes before the first one. A
-                            ' backslash inside a field shifts the columns on reload, and a line
-                            ' break inside a multiline field splits the record over two lines.
-                            sw.Write(trenner + ListView1.Items(ind).SubItems(sub_ind).Text)
+                            ' Fields are joined with "\" and nothing comes before the first one;
+                            ' Maskieren keeps a "\" or a line break inside a field from splitting it.
+                            sw.Write(trenner + Maskieren(ListView1.Items(ind).SubItems(sub_ind).Text))
                         Next
                         sw.WriteLine()
                     Next
@@ -109,43 +108,43 @@ Public Class Drucken
                 .RestoreDirectory = True
                 If (.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                     Dim fs As New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read)
-                    Dim sr As New StreamReader(fs)
-                    Dim line As String = sr.ReadLine()
-                    Dim pos As Integer = 0
-                    ' Nothing compares equal to an empty string, so an empty line stops reading
-                    ' just as end of file does.
-                    Do Until line = Nothing
-                        Dim nextpos As Integer = line.IndexOf("\", pos)
-                        ' pos is 0 here, so nextpos works as the length. Example: "a\b\c\d\e\f\g"
-                        ' gives nextpos 1, Spalte1 "a", and the next search starts at 2.
-                        Dim Spalte1 As String = line.Substring(pos, nextpos)
-                        pos = nextpos + 1
-                        nextpos = line.IndexOf("\", pos)
-                        Dim Spalte2 As String = line.Substring(pos, nextpos - pos)
-                        pos = nextpos + 1
-                        nextpos = line.IndexOf("\", pos)
-                        Dim Spalte3 As String = line.Substring(pos, nextpos - pos)
-                        pos = nextpos + 1
-                        nextpos = line.IndexOf("\", pos)
-                        Dim Spalte4 As String = line.Substring(pos, nextpos - pos)
-                        pos = nextpos + 1
-                        nextpos = line.IndexOf("\", pos)
-                        Dim Spalte5 As String = line.Substring(pos, nextpos - pos)
-                        pos = nextpos + 1
-                        nextpos = line.IndexOf("\", pos)
-                        Dim Spalte6 As String = line.Substring(pos, nextpos - pos)
-                        pos = nextpos + 1
-                        Dim Spalte7 As String = line.Substring(pos)
-                        Dim vL As New ListViewItem(New String() {Spalte1, Spalte2, Spalte3, Spalte4, Spalte5, Spalte6, Spalte7})
-                        Label24.Text = Spalte1 + " - " + Spalte2 + " - " + Spalte3 + " - " + Spalte4 + " - " + Spalte5 + " - " + Spalte6 + " _ " + Spalte7
-                        ' This also sets TextBox7 through TextBox1_TextChanged, so after loading,
-                        ' the file name field holds column 1 of the last record.
-                        TextBox1.Text = Spalte1
-                        ListView1.Items.Add(vL)
-                        pos = 0
-                        line = sr.ReadLine()
-                    Loop
-                    sr.Close()
+                    Using sr As New StreamReader(fs)
+                        Dim line As String = sr.ReadLine()
+                        Dim pos As Integer = 0
+                        ' Nothing compares equal to an empty string, so an empty line stops reading
+                        ' just as end of file does.
+                        Do Until line = Nothing
+                            Dim nextpos As Integer = line.IndexOf("\", pos)
+                            ' pos is 0 here, so nextpos works as the length. Example: "a\b\c\d\e\f\g"
+                            ' gives nextpos 1, Spalte1 "a", and the next search starts at 2.
+                            Dim Spalte1 As String = Entmaskieren(line.Substring(pos, nextpos))
+                            pos = nextpos + 1
+                            nextpos = line.IndexOf("\", pos)
+                            Dim Spalte2 As String = Entmaskieren(line.Substring(pos, nextpos - pos))
+                            pos = nextpos + 1
+                            nextpos = line.IndexOf("\", pos)
+                            Dim Spalte3 As String = Entmaskieren(line.Substring(pos, nextpos - pos))
+                            pos = nextpos + 1
+                            nextpos = line.IndexOf("\", pos)
+                            Dim Spalte4 As String = Entmaskieren(line.Substring(pos, nextpos - pos))
+                            pos = nextpos + 1
+                            nextpos = line.IndexOf("\", pos)
+                            Dim Spalte5 As String = Entmaskieren(line.Substring(pos, nextpos - pos))
+                            pos = nextpos + 1
+                            nextpos = line.IndexOf("\", pos)
+                            Dim Spalte6 As String = Entmaskieren(line.Substring(pos, nextpos - pos))
+                            pos = nextpos + 1
+                            Dim Spalte7 As String = Entmaskieren(line.Substring(pos))
+                            Dim vL As New ListViewItem(New String() {Spalte1, Spalte2, Spalte3, Spalte4, Spalte5, Spalte6, Spalte7})
+                            Label24.Text = Spalte1 + " - " + Spalte2 + " - " + Spalte3 + " - " + Spalte4 + " - " + Spalte5 + " - " + Spalte6 + " _ " + Spalte7
+                            ' This also sets TextBox7 through TextBox1_TextChanged, so after loading,
+                            ' the file name field holds column 1 of the last record.
+                            TextBox1.Text = Spalte1
+                            ListView1.Items.Add(vL)
+                            pos = 0
+                            line = sr.ReadLine()
+                        Loop
+                    End Using
                 End If
             End With
         Catch ex As Exception
@@ -287,7 +286,7 @@ Public Class Drucken
             Try
                 'Schluckt reinen Text, ansonsten Vorsicht!
                 Dim testFileStream As New System.IO.FileStream(datName, _
-                    FileMode.Open)
+                    FileMode.Open, FileAccess.Read)
                 ' Loads the file as plain text, so rich-text formatting codes are shown as
                 ' ordinary characters.
                 RichTextBox1.LoadFile(testFileStream, _

@@ -61,8 +61,7 @@ Public Class DruckTests
     Public Sub Abgebrochenes_Oeffnen_laesst_das_Drucken_gesperrt()
         Dim textanzeige As New Textkorr
         textanzeige.Show()
-        Dim meldungen = Bedienen(Sub() textanzeige.btnÖffnen.PerformClick(), Abbrechen(), Ok())
-        Assert.NotEmpty(meldungen.Single())
+        Assert.Empty(Bedienen(Sub() textanzeige.btnÖffnen.PerformClick(), Abbrechen()))
         Assert.False(textanzeige.btnDrucken.Enabled)
         Assert.False(textanzeige.btnSetup.Enabled)
 

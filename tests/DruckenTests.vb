@@ -21,10 +21,10 @@ Public Class DruckenTests
         Dim pfad = IO.Path.Combine(NeuerOrdner(), "Milchstrasse.dat")
         Dim f As New Drucken
         f.Show()
-        Eingeben(f, "Erde.dat", "1", "2", "3", "4", "5", "6")
+        Eingeben(f, "Erde.dat", "1", "2\3", "3", "4", "5" & vbCrLf & "5", "6")
         Eingeben(f, "Mond.dat", "7", "8", "9", "10", "11", "12")
         Bedienen(Sub() f.Button4.PerformClick(), Datei(pfad))
-        Assert.Equal({"Erde.dat\1\2\3\4\5\6", "Mond.dat\7\8\9\10\11\12"}, IO.File.ReadAllLines(pfad))
+        Assert.Equal({"Erde.dat\1\2%5C3\3\4\5%0D%0A5\6", "Mond.dat\7\8\9\10\11\12"}, IO.File.ReadAllLines(pfad))
 
         Dim neu As New Drucken
         neu.Show()

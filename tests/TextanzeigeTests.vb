@@ -25,10 +25,10 @@ Public Class TextanzeigeTests
         Dim pfad = IO.Path.Combine(NeuerOrdner(), "Readme.txt")
         Dim f As New Textkorr
         f.Show()
-        Eingeben(f, "Liesmich", "a", "b", "c", "d", "e", "Rest \ mit \ Strichen")
+        Eingeben(f, "Liesmich", "a", "b\c", "c", "d", "e" & vbCrLf & "f", "Rest \ mit \ Strichen")
         Eingeben(f, "Liesmich", "g", "h", "i", "j", "k", "l")
         Bedienen(Sub() f.Button4.PerformClick(), Datei(pfad))
-        Assert.Equal({"Liesmich\a\b\c\d\e\Rest \ mit \ Strichen", "Liesmich\g\h\i\j\k\l"}, IO.File.ReadAllLines(pfad))
+        Assert.Equal({"Liesmich\a\b%5Cc\c\d\e%0D%0Af\Rest %5C mit %5C Strichen", "Liesmich\g\h\i\j\k\l"}, IO.File.ReadAllLines(pfad))
 
         Dim neu As New Textkorr
         neu.Show()
