@@ -12,7 +12,7 @@ Public Class Textkorr
 #End Region
 
 #Region "Laden des gesamten Formulars"
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Textkorr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         initUI()
 
     End Sub
@@ -247,7 +247,7 @@ Public Class Textkorr
 
     End Sub
 
-    Private Sub Form3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Textkorr_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Delete Then
             ' Entf - Taste KeyCode 46
             For icx As Integer = ListView1.SelectedItems.Count - 1 To 0 Step -1

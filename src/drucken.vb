@@ -5,7 +5,7 @@ Public Class Drucken
     Dim DruckZeichenfolge As String
     Dim DruckFont As Font = New Font("Arial", 12)
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Drucken_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.initUI()
 
@@ -152,7 +152,7 @@ Public Class Drucken
         End Try
     End Sub
 
-    Private Sub Form3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Drucken_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Delete Then
             ' Runs backwards because each removal shrinks SelectedItems. KeyPreview makes the form
             ' see Delete first, so pressing Delete while typing in a text box also removes the
