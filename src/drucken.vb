@@ -42,8 +42,8 @@ Public Class Drucken
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
-        Dim form112 As New Form1
-        form112.Show()
+        Dim neuesFormular As New Form1
+        neuesFormular.Show()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
@@ -135,12 +135,12 @@ Public Class Drucken
                             Dim Spalte6 As String = Entmaskieren(line.Substring(pos, nextpos - pos))
                             pos = nextpos + 1
                             Dim Spalte7 As String = Entmaskieren(line.Substring(pos))
-                            Dim vL As New ListViewItem(New String() {Spalte1, Spalte2, Spalte3, Spalte4, Spalte5, Spalte6, Spalte7})
+                            Dim item As New ListViewItem(New String() {Spalte1, Spalte2, Spalte3, Spalte4, Spalte5, Spalte6, Spalte7})
                             Label24.Text = Spalte1 + " - " + Spalte2 + " - " + Spalte3 + " - " + Spalte4 + " - " + Spalte5 + " - " + Spalte6 + " _ " + Spalte7
                             ' This also sets TextBox7 through TextBox1_TextChanged, so after loading,
                             ' the file name field holds column 1 of the last record.
                             TextBox1.Text = Spalte1
-                            ListView1.Items.Add(vL)
+                            ListView1.Items.Add(item)
                             pos = 0
                             line = sr.ReadLine()
                         Loop
@@ -327,7 +327,7 @@ Public Class Drucken
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Me.Close()
-        Dim form4 As New Textkorr
-        form4.Show()
+        Dim neuesFormular As New Textkorr
+        neuesFormular.Show()
     End Sub
 End Class
