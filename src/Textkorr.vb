@@ -273,9 +273,9 @@ Public Class Textkorr
         OpenFileDialog1.Filter = "Textdateien (*.txt)|*.txt|Alle Dateien (*.*)|*.*"
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
-            Dim jspCurrentFile As String = OpenFileDialog1.FileName
+            Dim datName As String = OpenFileDialog1.FileName
             Try
-                Dim aktuelleDatei As New System.IO.FileStream(jspCurrentFile, IO.FileMode.Open, IO.FileAccess.Read)
+                Dim aktuelleDatei As New System.IO.FileStream(datName, IO.FileMode.Open, IO.FileAccess.Read)
                 RichTextBox1.LoadFile(aktuelleDatei, RichTextBoxStreamType.PlainText)
                 aktuelleDatei.Close()
                 ' Print text and the print and page setup buttons are only set once a file has

@@ -235,7 +235,7 @@ Public Class Drucken
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Format verwenden, um den abzudruckenden Text anzupassen
-        Dim imText As New StringFormat()
+        Dim einstellung As New StringFormat()
 
         ' Druckfläche innerhalb der Seitenränder festlegen, in Punkten (MarginBounds is in
         ' hundredths of an inch): Mono measures text in the printer's points whatever the page
@@ -245,29 +245,29 @@ Public Class Drucken
         e.MarginBounds.Top * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
 
         ' Verfügbare Fläche abzüglich einer Zeilenhöhe der Schrift berechnen
-        Dim GeschätzteAbmessungen As SizeF = New SizeF( _
+        Dim AusschnittDruckFlaeche As SizeF = New SizeF( _
         Druckfläche.Width, Druckfläche.Height - DruckFont.GetHeight(e.Graphics))
 
         ' Wort um Wort umbrechen
-        imText.Trimming = StringTrimming.Word
+        einstellung.Trimming = StringTrimming.Word
 
         ' Bestimmen, wie viele Zeichen und Zeilen auf die Seite passen
-        Dim Letzteerschienen, ZeilenArbeitszähler As Integer
+        Dim eingepasst, Zeilen As Integer
         ' The height is reduced by one font line so that a partly visible last line is not
-        ' counted. Letzteerschienen receives the number of characters that fit. Example: with 1000
+        ' counted. eingepasst receives the number of characters that fit. Example: with 1000
         ' characters and 700 fitting, the next page gets the remaining 300.
         e.Graphics.MeasureString(DruckZeichenfolge, DruckFont, _
-            GeschätzteAbmessungen, imText, Letzteerschienen, ZeilenArbeitszähler)
+            AusschnittDruckFlaeche, einstellung, eingepasst, Zeilen)
 
         ' Seitentext entnehmen
-        Dim Seitentext As String = DruckZeichenfolge.Substring(0, Letzteerschienen)
+        Dim Seitentext As String = DruckZeichenfolge.Substring(0, eingepasst)
 
         ' Text zeichnen
         e.Graphics.DrawString(Seitentext, DruckFont, _
-            System.Drawing.Brushes.Black, Druckfläche, imText)
+            System.Drawing.Brushes.Black, Druckfläche, einstellung)
 
-        If (Letzteerschienen < DruckZeichenfolge.Length) Then
-            DruckZeichenfolge = DruckZeichenfolge.Substring(Letzteerschienen)
+        If (eingepasst < DruckZeichenfolge.Length) Then
+            DruckZeichenfolge = DruckZeichenfolge.Substring(eingepasst)
             ' Weitere Seite drucken
             e.HasMorePages = True
         Else
@@ -285,13 +285,13 @@ Public Class Drucken
             Dim datName As String = OpenFileDialog1.FileName
             Try
                 'Schluckt reinen Text, ansonsten Vorsicht!
-                Dim testFileStream As New System.IO.FileStream(datName, _
+                Dim aktuelleDatei As New System.IO.FileStream(datName, _
                     FileMode.Open, FileAccess.Read)
                 ' Loads the file as plain text, so rich-text formatting codes are shown as
                 ' ordinary characters.
-                RichTextBox1.LoadFile(testFileStream, _
+                RichTextBox1.LoadFile(aktuelleDatei, _
                     RichTextBoxStreamType.PlainText)
-                testFileStream.Close()
+                aktuelleDatei.Close()
 
                 ' Füllt Zeichenfolge für Drucken
                 DruckZeichenfolge = RichTextBox1.Text
