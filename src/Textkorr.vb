@@ -43,7 +43,7 @@ Public Class Textkorr
     Public Sub initUI()
         '  Listview:Definition der Kopfzeilen:hier wird noch keine Zeile erzeugt sondern dient lediglich der Kante
 
-        Dim Schriftgroesse As Integer = ListView1.Font.SizeInPoints()	'Schriftgroesse des Listview
+        Dim Schriftgroesse As Integer = ListView1.Font.SizeInPoints	'Schriftgroesse des Listview
 
 
         ' The first header takes the TextBox7 text present at load time and does not follow later
@@ -266,7 +266,7 @@ Public Class Textkorr
 
 #End Region
 
-#Region "Textanzeige als RichBox: Äffnen und Drucken"
+#Region "Textanzeige als RichBox: Öffnen und Drucken"
 
     Private Sub btnÖffnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnÖffnen.Click
 

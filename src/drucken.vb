@@ -198,7 +198,7 @@ Public Class Drucken
     Private Sub btnDrucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDrucken.Click
         Try
             ' Verwendet temporaere Einstelllungen
-            PrintDocument1.DefaultPageSettings() = EinstellungDruckseite
+            PrintDocument1.DefaultPageSettings = EinstellungDruckseite
 
             ' Übernimmt den Inhalt des TextFelds als Druckzeichenfolge
             DruckZeichenfolge = RichTextBox1.Text
